@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents COMPortSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonOpenCOM As System.Windows.Forms.Button
+    Friend WithEvents TextBoxOUT As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonCloseCOM As System.Windows.Forms.Button
+    Friend WithEvents BaudRateSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TotPingErrorsText As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents COMGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ButtonClearMonitor As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents PercentErrorsText As System.Windows.Forms.TextBox
+    Friend WithEvents TotPingsText As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonClearTestMode As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents AdcPacketTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RSSITextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonClearAdcCiclico As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxTest As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxNormal As System.Windows.Forms.CheckBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents errAdcPacketTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents controlTimerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents errTxAdcPercentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents buttonPot5dBm As System.Windows.Forms.RadioButton
+    Friend WithEvents buttonPot20dBm As System.Windows.Forms.RadioButton
+    Friend WithEvents buttonPot10dBm As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RbuttoSF6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF9 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents RButtonBW2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonBW0 As System.Windows.Forms.RadioButton
+
+End Class
