@@ -300,6 +300,7 @@ Partial Public Class Form1
     Private Sub RXNormal()
         ' This counts packets since the last Clear. ClearButton resets it to 0.
         Packet_Counter += 1
+        Packet_CounterTotal += 1
         Me.AdcPacketTextBox.Text = (Packet_Counter.ToString)
 
         Me.TextBoxOUT.AppendText((DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff")) + " _  ")
