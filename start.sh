@@ -26,7 +26,7 @@ trap 'kill $pids 2>/dev/null; rm -rf "$far"' EXIT
 while [ ! -e $port ] || [ ! -e "$far/module" ]; do sleep 0.1; done
 mono "$module" "$far/module" "$@" &
 pids="$pids $!"
-echo "LoRa module stand-in on $port" >&2
+echo "Program end of the pty pair: $port" >&2
 
 export MONO_IOMAP=all LD_PRELOAD=$shim
 if [ -n "${DISPLAY:-}" ]; then

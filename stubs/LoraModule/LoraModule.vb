@@ -21,6 +21,7 @@ Module LoraModule
         Dim input As New FileStream(args(0), FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
         Dim receiver As New Thread(Sub() Receive(input)) With {.IsBackground = True}
         receiver.Start()
+        Console.WriteLine("LoRa module stand-in on " & args(0))
         Dim count = 0
         Do
             Thread.Sleep(1000 * Math.Max(1, Registers(30)))
@@ -119,8 +120,9 @@ Module LoraModule
         SendLine(text)
     End Sub
 
+    ''' <summary>A line ends in LF, the NewLine that the program's ReadLine reads up to.</summary>
     Sub SendLine(text As String)
-        Send(Latin1.GetBytes(text & vbCrLf))
+        Send(Latin1.GetBytes(text & vbLf))
         Thread.Sleep(150)
     End Sub
 
