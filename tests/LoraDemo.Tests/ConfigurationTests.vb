@@ -30,11 +30,7 @@ Public Class ConfigurationTests
                 again.BaudRateSelect.SelectedItem = "9600"
                 again.ButtonOpenCOM.PerformClick()
                 again.CommandModebtn.PerformClick()
-                Assert.True(Rig.Wait(Function()
-                                         If again.SerialPort1.BytesToRead > 0 Then again.SerialPort1_DataReceived(again.SerialPort1, Nothing)
-                                         Application.DoEvents()
-                                         Return again.DebugLabel.Text.EndsWith("ERROR" & vbNewLine & "ConfStatus=TRUE")
-                                     End Function))
+                Assert.True(Rig.ReceiveUntil(again, Function() again.DebugLabel.Text.EndsWith("ERROR" & vbNewLine & "ConfStatus=TRUE")))
                 again.SerialPort1.Close()
             End Using
         End Using

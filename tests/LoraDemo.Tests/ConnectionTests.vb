@@ -14,9 +14,8 @@ Public Class ConnectionTests
     <Fact>
     Public Sub ClickingThePortBox_ListsTheModulePortOnce()
         Using rig As New Rig()
-            Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            click.Invoke(rig.Form.COMPortSelect, {EventArgs.Empty})
-            click.Invoke(rig.Form.COMPortSelect, {EventArgs.Empty})
+            Rig.RaiseClick(rig.Form.COMPortSelect)
+            Rig.RaiseClick(rig.Form.COMPortSelect)
             Assert.Single(rig.Form.COMPortSelect.Items.Cast(Of String)(), rig.Port)
         End Using
     End Sub

@@ -5,7 +5,7 @@
 Friend NotInheritable Class Rig
     Implements IDisposable
 
-    ReadOnly Link As String
+    Public ReadOnly Port As String
     ReadOnly FarEnd As String = Path.Combine(Path.GetTempPath(), "lora-module-" & Guid.NewGuid().ToString("N"))
     ReadOnly Relay As Process
     ReadOnly Radio As Process
@@ -17,9 +17,9 @@ Friend NotInheritable Class Rig
         While Taken("/dev/ttyUSB" & n)
             n += 1
         End While
-        Link = "/dev/ttyUSB" & n
-        Relay = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={Link} pty,raw,echo=0,link={FarEnd}") With {.UseShellExecute = False})
-        Wait(Function() Taken(Link) AndAlso Taken(FarEnd))
+        Port = "/dev/ttyUSB" & n
+        Relay = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={Port} pty,raw,echo=0,link={FarEnd}") With {.UseShellExecute = False})
+        Wait(Function() Taken(Port) AndAlso Taken(FarEnd))
         Dim stand_in = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LoraModule.exe")
         Radio = Process.Start(New ProcessStartInfo("mono", $"{stand_in} {FarEnd} {moduleOptions}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler Radio.OutputDataReceived, Sub(sender, e)
@@ -34,12 +34,6 @@ Friend NotInheritable Class Rig
         Form.Show()
         Application.DoEvents()
     End Sub
-
-    Public ReadOnly Property Port As String
-        Get
-            Return Link
-        End Get
-    End Property
 
     ReadOnly Property Printed As String
         Get
@@ -72,7 +66,7 @@ Friend NotInheritable Class Rig
     ''' <summary>Chooses the port and the baud rate as a user does and clicks Open COM.</summary>
     Public Sub Open(baud As String)
         Form.UpdateCOMPortList()
-        Form.COMPortSelect.SelectedItem = Link
+        Form.COMPortSelect.SelectedItem = Port
         Form.BaudRateSelect.SelectedItem = baud
         Form.ButtonOpenCOM.PerformClick()
     End Sub
@@ -102,12 +96,21 @@ Friend NotInheritable Class Rig
     ''' port's event calls it, then the BeginInvoke it queued, until done holds (10 s at most).
     ''' </summary>
     Public Function ReceiveUntil(done As Func(Of Boolean)) As Boolean
+        Return ReceiveUntil(Form, done)
+    End Function
+
+    Public Shared Function ReceiveUntil(form As Form1, done As Func(Of Boolean)) As Boolean
         Return Wait(Function()
-                        If Form.SerialPort1.IsOpen AndAlso Form.SerialPort1.BytesToRead > 0 Then Form.SerialPort1_DataReceived(Form.SerialPort1, Nothing)
+                        If form.SerialPort1.IsOpen AndAlso form.SerialPort1.BytesToRead > 0 Then form.SerialPort1_DataReceived(form.SerialPort1, Nothing)
                         Application.DoEvents()
                         Return done()
                     End Function)
     End Function
+
+    ''' <summary>Raises a control's Click as a mouse click does, also where PerformClick would not (a combo box, a hidden button).</summary>
+    Public Shared Sub RaiseClick(control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
 
     Public Function WaitReceived(text As String) As Boolean
         Return Wait(Function() Received.Contains(text))
@@ -149,7 +152,7 @@ Friend NotInheritable Class Rig
             If Not child.HasExited Then child.Kill()
             child.WaitForExit()
         Next
-        File.Delete(Link)
+        File.Delete(Port)
         File.Delete(FarEnd)
     End Sub
 

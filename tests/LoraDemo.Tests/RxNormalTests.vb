@@ -17,11 +17,7 @@ Public Class RxNormalTests
         Assert.Contains("OPEN, working in RX NORMAL MODE", rig.Log)
     End Sub
 
-    Private Shared Sub ClickResetValori(rig As Rig)
-        ' The designer hides this button, so PerformClick would not raise its Click.
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(rig.Form.ButtonClearAdcCiclico, {EventArgs.Empty})
-    End Sub
-
+    ' Reset Valori (ButtonClearAdcCiclico) is hidden by the designer, so PerformClick would not raise its Click.
     <Fact>
     Public Sub RxNormal_CountsFramesShowsThemInHexAndDecodesRssi()
         Using rig As New Rig("--adc")
@@ -39,7 +35,7 @@ Public Class RxNormalTests
             Assert.True(rig.ReceiveUntil(Function() rig.Form.AdcPacketTextBox.Text = "1"))
             Assert.Contains("Packet Number: 3 ", rig.Log)
 
-            Assert.Equal("Cancellare i valori della modalità TxAdcCiclico?", Rig.Answer(DialogResult.Yes, Sub() ClickResetValori(rig)))
+            Assert.Equal("Cancellare i valori della modalità TxAdcCiclico?", Rig.Answer(DialogResult.Yes, Sub() Rig.RaiseClick(rig.Form.ButtonClearAdcCiclico)))
             Assert.Equal({"", ""}, {rig.Form.AdcPacketTextBox.Text, rig.Form.RSSITextBox.Text})
 
             rig.Form.RSSIEnButton.PerformClick()
@@ -52,7 +48,7 @@ Public Class RxNormalTests
         Using rig As New Rig("--adc")
             StartRxNormal(rig, rig.Form.NetNoRadioButton2, False)
             Assert.True(rig.ReceiveUntil(Function() rig.Form.AdcPacketTextBox.Text = "1"))
-            Rig.Answer(DialogResult.No, Sub() ClickResetValori(rig))
+            Rig.Answer(DialogResult.No, Sub() Rig.RaiseClick(rig.Form.ButtonClearAdcCiclico))
             Assert.Equal("1", rig.Form.AdcPacketTextBox.Text)
         End Using
     End Sub
