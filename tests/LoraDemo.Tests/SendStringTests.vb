@@ -49,7 +49,7 @@ Public Class SendStringTests
         Using rig As New Rig()
             rig.Open("115200")
             rig.Form.NetYesRadioButton1.Checked = True
-            Assert.Equal(Syntax & vbCrLf & "For example: 0x0002 is equal to \x0002", Send(rig, "Hello").Replace(vbLf, vbCrLf).Replace(vbCr & vbCr, vbCr))
+            Assert.Equal(Syntax & Environment.NewLine & "For example: 0x0002 is equal to \x0002", Send(rig, "Hello"))
             Assert.StartsWith(Syntax, Send(rig, "\xZZ02Hi"))
             Assert.Contains("Remember that the address must be between", Send(rig, "\x12"))
             rig.Form.NetNoRadioButton1.Checked = True
