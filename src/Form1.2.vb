@@ -45,8 +45,9 @@ Partial Public Class Form1
         End Try
 
         '''''''''''''''''''''''''''''''''''''''''''''
-        'Add DataReceived Events for serial port1
+        'Add DataReceived Events for serial port1, once: Handles has added it already
         ''''''''''''''''''''''''''''''''''''''''''''
+        RemoveHandler SerialPort1.DataReceived, AddressOf SerialPort1_DataReceived
         AddHandler SerialPort1.DataReceived, AddressOf SerialPort1_DataReceived
 
         'Try to open serial port1
@@ -244,35 +245,30 @@ Partial Public Class Form1
     '<Serial Port Receiver>
     '<Serial Port Handling displays data in windows>
 
-    'mette data in msg e in old_msg string
+    'legge una riga (passata ad AnalyzeSerialData, che la mette in msg e old_msg) o un frame
     Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
 
+        Dim line As String = Nothing
         Try
-            ' This runs on the serial port's worker thread, so it only fills fields. All control
-            ' updates happen in AnalyzeSerialData through BeginInvoke.
+            ' This runs on the serial port's worker thread, so it only reads a line or fills the
+            ' frame fields. All control updates happen in AnalyzeSerialData through BeginInvoke.
             If isRXNormalTXADC = False Then
-
-                ' The previous line is kept in old_msg before msg is overwritten.
-                old_msg = msg
 
                 If isConfStatus = False And is115200 = True Then
 
                     ' With the network on at 115200 outside configuration mode, each line starts
-                    ' with three framing characters, SOH/EOT included, which are cut off. What
-                    ' follows in the buffer is then dropped.
+                    ' with three framing characters, SOH/EOT included, which are cut off.
                     If isNetEnabled = True Then
 
                         'stringa viene ricevuta con 3 caratteri prima compresi SOH EOT che servono per identificare righe se si lascia settato end leggendo lineacome fa io lo tolgo a mano senza usare stream
-                        msg = SerialPort1.ReadLine.Substring(3)
-                        SerialPort1.DiscardInBuffer()
-                        SerialPort1.DiscardInBuffer()
+                        line = SerialPort1.ReadLine.Substring(3)
 
                     Else
-                        msg = SerialPort1.ReadLine
+                        line = SerialPort1.ReadLine
                     End If
 
                 Else
-                    msg = SerialPort1.ReadLine
+                    line = SerialPort1.ReadLine
                 End If
 
             ElseIf (isRXNormalTXADC = True) Then
@@ -317,12 +313,12 @@ Partial Public Class Form1
                     msg15 = 0
                 End If
 
-            End If
+                ' Whatever follows the frame just read is discarded, so one event yields at most
+                ' one frame. A line leaves the lines after it for the next events.
+                SerialPort1.DiscardOutBuffer()
+                SerialPort1.DiscardInBuffer()
 
-            ' Whatever follows the line or frame just read is discarded, so one event yields at
-            ' most one message.
-            SerialPort1.DiscardOutBuffer()
-            SerialPort1.DiscardInBuffer()
+            End If
 
         Catch ex As Exception
             ' On a read error the UI is not updated. Only SerialError records it.
@@ -330,15 +326,20 @@ Partial Public Class Form1
             Exit Sub
         End Try
 
-        ' BeginInvoke queues the analysis on the UI thread and returns at once.
-        Me.BeginInvoke(MethodDelegateAnalyzeSerialData)
+        ' BeginInvoke queues the analysis of this line, or of the frame when there is none, on the
+        ' UI thread and returns at once.
+        Me.BeginInvoke(MethodDelegateAnalyzeSerialData, line)
 
     End Sub
 
-    Sub AnalyzeSerialData()
-        ' In RX Normal TX ADC mode the frame goes to RXNormal only. It is not shown as text and
-        ' not decoded.
-        If isRXNormalTXADC = False Then
+    Sub AnalyzeSerialData(ByVal line As String)
+        ' A frame read in RX Normal TX ADC mode comes with no line and goes to RXNormal only. It is
+        ' not shown as text and not decoded.
+        If line IsNot Nothing Then
+
+            ' The previous line is kept in old_msg before msg is overwritten.
+            old_msg = msg
+            msg = line
 
             'ADD TIMESTAMP  AND LOAD Message in textbox_receive
             TextBoxOUT.AppendText(DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") & " _ " & msg & Environment.NewLine)

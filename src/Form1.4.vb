@@ -7,9 +7,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Takes no arguments and returns nothing, so any method bound to it must read the serial data
-    ''' it works on from form fields rather than from parameters.
+    ''' Takes the line that was read, Nothing for a frame, and returns nothing. A frame is read from
+    ''' the form's fields msg0 to msg15.
     ''' </summary>
-    Private Delegate Sub DelegateAnalyzeSerialData()
+    Private Delegate Sub DelegateAnalyzeSerialData(ByVal line As String)
 
 End Class

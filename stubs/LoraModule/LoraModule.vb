@@ -3,8 +3,7 @@
 ' expects a module to, from its own registers: "++++" enters command mode, ATSn=v, ATS90, ATS91=1,
 ' ATCC and ATWR are served there, and out of command mode it sends PING/PONG lines (S92=1 master,
 ' S92=2 slave) or, started with --adc, binary ADC frames every S30 seconds. Every chunk it receives
-' is printed to stdout as text and hex. Lines it sends are paced, since the program reads one line
-' per DataReceived event and discards the rest of the buffer.
+' is printed to stdout as text and hex. Lines it sends go out back to back, as a module's do.
 Module LoraModule
 
     ReadOnly Defaults As New Dictionary(Of Integer, Integer) From {
@@ -123,7 +122,6 @@ Module LoraModule
     ''' <summary>A line ends in LF, the NewLine that the program's ReadLine reads up to.</summary>
     Sub SendLine(text As String)
         Send(Latin1.GetBytes(text & vbLf))
-        Thread.Sleep(150)
     End Sub
 
     ''' <summary>8 data bytes (frame number, ADC reading), 2 RSSI bytes (FF, RSSI in two's complement)

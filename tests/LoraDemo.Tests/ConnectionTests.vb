@@ -116,6 +116,27 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Public Sub Monitor_AfterAReopen_EachEventReadsOneLineAndEachLineIsShownOnce()
+        Using rig As New Rig()
+            rig.Open("9600")
+            Rig.Answer(DialogResult.Yes, AddressOf rig.Form.ButtonCloseCOM.PerformClick)
+            rig.EnterCommandMode()
+            ' A read that waits past the burst fails the test instead of hanging it.
+            rig.Form.SerialPort1.ReadTimeout = 1000
+            rig.Form.RegisterListButton.PerformClick()
+            ' The module's nine register lines, 78 bytes, arrive in one burst.
+            Assert.True(Rig.Wait(Function() rig.Form.SerialPort1.BytesToRead = 78))
+            ' One event takes one line, "S 2= 2" and its LF.
+            rig.RaiseDataReceived()
+            Assert.Equal(78 - 7, rig.Form.SerialPort1.BytesToRead)
+            ' The next line is read before the form has shown the first.
+            rig.RaiseDataReceived()
+            Application.DoEvents()
+            Assert.Matches("_ COMMAND-MODE\r?\n.* _ S 2= 2\r?\n.* _ S 4= 2\r?\n$", rig.Form.TextBoxOUT.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EventLog_AppendsEachEventInOrderToLoRaTxtInTheWorkingDirectory()
         Using rig As New Rig()
             File.WriteAllText("LoRa.txt", "earlier session" & Environment.NewLine)

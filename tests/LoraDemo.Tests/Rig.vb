@@ -107,6 +107,12 @@ Friend NotInheritable Class Rig
                     End Function)
     End Function
 
+    ''' <summary>Raises the port's DataReceived once, as the port does when bytes arrive: every handler attached to it runs.</summary>
+    Public Sub RaiseDataReceived()
+        Dim chars = Activator.CreateInstance(GetType(IO.Ports.SerialDataReceivedEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {IO.Ports.SerialData.Chars}, Nothing)
+        GetType(IO.Ports.SerialPort).GetMethod("OnDataReceived", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {chars.GetType()}, Nothing).Invoke(Form.SerialPort1, {chars})
+    End Sub
+
     ''' <summary>Raises a control's Click as a mouse click does, also where PerformClick would not (a combo box, a hidden button).</summary>
     Public Shared Sub RaiseClick(control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
