@@ -37,11 +37,16 @@ Partial Public Class Form1
             SerialPort1.Parity = IO.Ports.Parity.None
             SerialPort1.StopBits = IO.Ports.StopBits.One
             SerialPort1.DataBits = 8
-            SerialPort1.Handshake = IO.Ports.Handshake.RequestToSendXOnXOff
+            SerialPort1.Handshake = IO.Ports.Handshake.None
             SerialPort1.RtsEnable = False
             SerialPort1.DtrEnable = True
+            ' Chr makes an address byte a character of the culture's ANSI code page; this turns it
+            ' back into the same byte.
+            SerialPort1.Encoding = System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
 
         Catch ex As Exception
+            MsgBox("The COM Port " + COMPortSelect.Text + " can't be opened")
+            Exit Sub
         End Try
 
         '''''''''''''''''''''''''''''''''''''''''''''

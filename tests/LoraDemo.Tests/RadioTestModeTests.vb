@@ -29,6 +29,21 @@ Public Class RadioTestModeTests
     End Sub
 
     <Fact>
+    Public Sub WithTheNetworkOn_CountsPingAndPongFromAnAddressWhoseLowByteIsXon()
+        Using rig As New Rig()
+            ' With the network on, each radio line starts with SOH, EOT and the address' low byte, here 11 (XON).
+            rig.Configure("ATS12=0011", rig.Form.NetONbtn, rig.Form.PPMasterbtn)
+            rig.Open("115200")
+            rig.Form.NetYesRadioButton1.Checked = True
+            rig.Form.TabControl.SelectTab(rig.Form.TabPage2)
+            rig.Form.CheckBoxTest.Checked = True
+            ' "PONG *RxTO" comes right after its PING line.
+            Assert.True(rig.ReceiveUntil(Function() rig.Form.TotPingErrorsText.Text = "1"))
+            Assert.Matches("_ PING \d+\r?\n.* _ PONG \*RxTO\r?\n$", rig.Form.TextBoxOUT.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ResetValori_No_KeepsTheCounts()
         Using rig As New Rig()
             StartAsPingPongMaster(rig)

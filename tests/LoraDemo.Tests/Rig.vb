@@ -78,12 +78,13 @@ Friend NotInheritable Class Rig
         Assert.True(ReceiveUntil(Function() Form.TextBoxOUT.Text.Contains("COMMAND-MODE")))
     End Sub
 
-    ''' <summary>Sets the module's registers through the preset buttons in command mode at 9600, then
-    ''' leaves command mode and closes the port, as a user does before working at 115200.</summary>
-    Public Sub Configure(ParamArray presets As Button())
+    ''' <summary>Sets the module's registers through the preset buttons in command mode at 9600, and a
+    ''' typed command for a text, then leaves command mode and closes the port, as a user does before
+    ''' working at 115200.</summary>
+    Public Sub Configure(ParamArray presets As Object())
         EnterCommandMode()
         For Each preset In presets
-            preset.PerformClick()
+            If TypeOf preset Is Button Then CType(preset, Button).PerformClick() Else Form.CommandBox.Text = preset : Form.ButtonSendCommand.PerformClick()
             Assert.True(WaitReceived(Form.CommandBox.Text))
         Next
         Form.CommandModebtn.PerformClick()

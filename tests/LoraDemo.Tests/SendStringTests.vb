@@ -40,7 +40,9 @@ Public Class SendStringTests
             rig.Form.CommandBox.Text = "\x2b7Eok"
             rig.Form.ButtonSendCommand_Click(rig.Form.ButtonSendCommand, EventArgs.Empty)
             Assert.True(Rig.Wait(Function() rig.ReceivedHex.EndsWith("2B 7E 6F 6B 0D 0A")))
-            Assert.Equal("5A 3C 6F 6B 0D 0A 2B 7E 6F 6B 0D 0A", rig.ReceivedHex)
+            Assert.Null(Send(rig, "\x80FFok"))
+            Assert.True(Rig.Wait(Function() rig.ReceivedHex.EndsWith("80 FF 6F 6B 0D 0A")))
+            Assert.Equal("5A 3C 6F 6B 0D 0A 2B 7E 6F 6B 0D 0A 80 FF 6F 6B 0D 0A", rig.ReceivedHex)
         End Using
     End Sub
 
