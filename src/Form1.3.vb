@@ -52,12 +52,14 @@ Partial Public Class Form1
 
     Private Sub CheckBoxRxNormal_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxRxNormal.CheckedChanged
         ' This flag flips on every CheckedChanged, checked or unchecked, including the uncheck
-        ' made from CheckBoxTest's handler. When it flips from True to False, both serial buffers
-        ' are emptied. This code runs outside the Try.
+        ' made from CheckBoxTest's handler. When it flips from True to False, both buffers of an
+        ' open port are emptied. This code runs outside the Try.
         If (isRXNormalTXADC) Then
             isRXNormalTXADC = False
-            Me.SerialPort1.DiscardInBuffer()
-            Me.SerialPort1.DiscardOutBuffer()
+            If Me.SerialPort1.IsOpen Then
+                Me.SerialPort1.DiscardInBuffer()
+                Me.SerialPort1.DiscardOutBuffer()
+            End If
         Else
             isRXNormalTXADC = True
         End If

@@ -123,13 +123,14 @@ Friend NotInheritable Class Rig
         Return Wait(Function() Received.Contains(text))
     End Function
 
-    ''' <summary>Runs action and answers each message box it opens; returns the first box's text, or Nothing when none opened.</summary>
+    ''' <summary>Runs action and answers each message box it opens; returns their texts joined by " | ", or Nothing when none opened.</summary>
     Public Shared Function Answer(result As DialogResult, action As Action) As String
         Dim text As String = Nothing
         Using answering As New Windows.Forms.Timer With {.Interval = 50}
             AddHandler answering.Tick, Sub()
                                            For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                               If text Is Nothing Then text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                               If box.DialogResult = result Then Continue For
+                                               text = If(text Is Nothing, "", text & " | ") & CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
                                                box.DialogResult = result
                                            Next
                                        End Sub
