@@ -611,7 +611,8 @@ Partial Public Class Form1
                 MsgBox("To insert a destination address the correct syntax is: \xnnnn" & Environment.NewLine _
         & "For example: 0x0002 is equal to \x0002")
             End If
-        ElseIf NetNoRadioButton1.Checked = True Then
+        ElseIf NetNoRadioButton1.Checked = True And Not (CommandBox.Text.Contains("LCC>>") Or CommandBox.Text.StartsWith("++++") Or CommandBox.Text.Contains("AT")) Then
+            ' With the network off this writes the text that is not a command; commands went out above.
             SerialPort1.Write(CommandBox.Text & vbCrLf)
         End If
 

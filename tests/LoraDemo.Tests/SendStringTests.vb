@@ -17,6 +17,12 @@ Public Class SendStringTests
             Assert.True(rig.WaitReceived("Hello radio.."))
             Assert.Equal("48 65 6C 6C 6F 20 72 61 64 69 6F 0D 0A", rig.ReceivedHex)
             Assert.Contains("String sent= Hello radio", rig.Log)
+            ' A command typed in the command box goes out once.
+            rig.Form.CommandBox.Text = "ATS7=1"
+            rig.Form.ButtonSendCommand_Click(rig.Form.ButtonSendCommand, EventArgs.Empty)
+            Send(rig, "end")
+            Assert.True(rig.WaitReceived("end.."))
+            Assert.Equal("Hello radio..ATS7=1..end..", rig.Received)
         End Using
     End Sub
 
