@@ -179,8 +179,8 @@ Partial Public Class Form1
 
 
         ' This runs before Close so that the command-mode button can still write its exit command
-        ' to the open port.
-        If isConfStatus Then
+        ' to the open port, and only while the button offers the exit, so that it never sends "++++".
+        If isConfStatus And CommandModebtn.Text = "Exit Command Mode" Then
             CommandModebtn.PerformClick()
         End If
 
@@ -581,6 +581,8 @@ Partial Public Class Form1
                         Case 97 To 102
                             SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 87)
                     End Select
+                    ' A character that is not a hex digit keeps its character code, above 15.
+                    If SendAddressHex1ByteInt > 15 Or SendAddressHex2ByteInt > 15 Or SendAddressHex3ByteInt > 15 Or SendAddressHex4ByteInt > 15 Then Throw New FormatException()
 
                     ' Two nibbles make one byte, high nibble first. For example "00" and "2A" give
                     ' 0x00 and 0x2A, that is 0*16+0 = 0 and 2*16+10 = 42.
@@ -683,6 +685,8 @@ Partial Public Class Form1
                         Case 97 To 102
                             SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 87)
                     End Select
+                    ' A character that is not a hex digit keeps its character code, above 15.
+                    If SendAddressHex1ByteInt > 15 Or SendAddressHex2ByteInt > 15 Or SendAddressHex3ByteInt > 15 Or SendAddressHex4ByteInt > 15 Then Throw New FormatException()
 
                     SendAddressHex1Byte = CByte(SendAddressHex1ByteInt * 16 + SendAddressHex2ByteInt)
                     SendAddressHex2Byte = CByte(SendAddressHex3ByteInt * 16 + SendAddressHex4ByteInt)
