@@ -47,7 +47,7 @@ Partial Class Form1
     Friend WithEvents buttonPot10dBm As System.Windows.Forms.RadioButton
     Friend WithEvents RButtonSF8 As System.Windows.Forms.RadioButton
     Friend WithEvents RButtonSF7 As System.Windows.Forms.RadioButton
-    Friend WithEvents RbuttoSF6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButtonSF6 As System.Windows.Forms.RadioButton
     Friend WithEvents RButtonSF12 As System.Windows.Forms.RadioButton
     Friend WithEvents RButtonSF11 As System.Windows.Forms.RadioButton
     Friend WithEvents RButtonSF10 As System.Windows.Forms.RadioButton

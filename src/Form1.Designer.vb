@@ -46,7 +46,7 @@ Partial Class Form1
         Me.buttonPot10dBm = New System.Windows.Forms.RadioButton()
         Me.buttonPot20dBm = New System.Windows.Forms.RadioButton()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
-        Me.RbuttoSF6 = New System.Windows.Forms.RadioButton()
+        Me.RButtonSF6 = New System.Windows.Forms.RadioButton()
         Me.RButtonSF12 = New System.Windows.Forms.RadioButton()
         Me.RButtonSF7 = New System.Windows.Forms.RadioButton()
         Me.RButtonSF11 = New System.Windows.Forms.RadioButton()
@@ -524,7 +524,7 @@ Partial Class Form1
         '
         'GroupBox8
         '
-        Me.GroupBox8.Controls.Add(Me.RbuttoSF6)
+        Me.GroupBox8.Controls.Add(Me.RButtonSF6)
         Me.GroupBox8.Controls.Add(Me.RButtonSF12)
         Me.GroupBox8.Controls.Add(Me.RButtonSF7)
         Me.GroupBox8.Controls.Add(Me.RButtonSF11)
@@ -539,18 +539,18 @@ Partial Class Form1
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "Spreading Factor"
         '
-        'RbuttoSF6
+        'RButtonSF6
         '
-        Me.RbuttoSF6.AutoSize = True
-        Me.RbuttoSF6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RbuttoSF6.Location = New System.Drawing.Point(6, 25)
-        Me.RbuttoSF6.Name = "RbuttoSF6"
-        Me.RbuttoSF6.Size = New System.Drawing.Size(31, 17)
-        Me.RbuttoSF6.TabIndex = 62
-        Me.RbuttoSF6.TabStop = True
-        Me.RbuttoSF6.Text = "6"
-        Me.ToolTip1.SetToolTip(Me.RbuttoSF6, "SF = 64 chip/symbol")
-        Me.RbuttoSF6.UseVisualStyleBackColor = True
+        Me.RButtonSF6.AutoSize = True
+        Me.RButtonSF6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RButtonSF6.Location = New System.Drawing.Point(6, 25)
+        Me.RButtonSF6.Name = "RButtonSF6"
+        Me.RButtonSF6.Size = New System.Drawing.Size(31, 17)
+        Me.RButtonSF6.TabIndex = 62
+        Me.RButtonSF6.TabStop = True
+        Me.RButtonSF6.Text = "6"
+        Me.ToolTip1.SetToolTip(Me.RButtonSF6, "SF = 64 chip/symbol")
+        Me.RButtonSF6.UseVisualStyleBackColor = True
         '
         'RButtonSF12
         '

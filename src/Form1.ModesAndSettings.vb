@@ -154,17 +154,17 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RbuttoSF6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RbuttoSF6.CheckedChanged
-        If RbuttoSF6.Checked = True Then
-            Me.RbuttoSF6.ForeColor = Color.Blue
-            Me.RbuttoSF6.Text = "6"
+    Private Sub RButtonSF6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RButtonSF6.CheckedChanged
+        If RButtonSF6.Checked = True Then
+            Me.RButtonSF6.ForeColor = Color.Blue
+            Me.RButtonSF6.Text = "6"
             ' Only the newly checked button writes "ATS5=". The one being unchecked just resets
             ' its look, so each selection sends one command.
             Me.SerialPort1.Write("ATS5=6" + vbCrLf)
             My.Computer.FileSystem.WriteAllText(".\LoRa.txt", DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + "   String sent= ATS5=6" + Environment.NewLine, True)
         Else
-            Me.RbuttoSF6.Text = "6"
-            Me.RbuttoSF6.ForeColor = Control.DefaultForeColor
+            Me.RButtonSF6.Text = "6"
+            Me.RButtonSF6.ForeColor = Control.DefaultForeColor
         End If
     End Sub
 

@@ -161,7 +161,7 @@ Partial Public Class Form1
         RButtonBW1.Checked = False
         RButtonBW2.Checked = False
 
-        RbuttoSF6.Checked = False
+        RButtonSF6.Checked = False
         RButtonSF7.Checked = False
         RButtonSF8.Checked = False
         RButtonSF9.Checked = False
@@ -494,7 +494,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox1_Clicked(sender As Object, e As EventArgs) Handles COMPortSelect.Click
+    Private Sub COMPortSelect_Click(sender As Object, e As EventArgs) Handles COMPortSelect.Click
         UpdateCOMPortList()
     End Sub
 

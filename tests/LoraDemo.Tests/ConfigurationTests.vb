@@ -106,7 +106,7 @@ Public Class ConfigurationTests
             rig.EnterCommandMode()
             Dim choices As New Dictionary(Of RadioButton, String) From {
                 {rig.Form.buttonPot5dBm, "ATS4=0"}, {rig.Form.buttonPot10dBm, "ATS4=1"}, {rig.Form.buttonPot20dBm, "ATS4=2"},
-                {rig.Form.RbuttoSF6, "ATS5=6"}, {rig.Form.RButtonSF7, "ATS5=7"}, {rig.Form.RButtonSF8, "ATS5=8"}, {rig.Form.RButtonSF9, "ATS5=9"},
+                {rig.Form.RButtonSF6, "ATS5=6"}, {rig.Form.RButtonSF7, "ATS5=7"}, {rig.Form.RButtonSF8, "ATS5=8"}, {rig.Form.RButtonSF9, "ATS5=9"},
                 {rig.Form.RButtonSF10, "ATS5=10"}, {rig.Form.RButtonSF11, "ATS5=11"}, {rig.Form.RButtonSF12, "ATS5=12"},
                 {rig.Form.RButtonBW0, "ATS2=0"}, {rig.Form.RButtonBW1, "ATS2=1"}, {rig.Form.RButtonBW2, "ATS2=2"}}
             Dim previous As RadioButton = Nothing
