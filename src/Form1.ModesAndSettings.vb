@@ -21,7 +21,7 @@ Partial Public Class Form1
                 Me.SerialPort1.BaudRate = 115200
 
                 Me.SerialPort1.Open()
-                If (Me.SerialPort1.IsOpen = True) Then
+                If Me.SerialPort1.IsOpen = True Then
                     Me.TextBoxOUT.AppendText(DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + "PORT " + Me.COMPortSelect.Text + " OPEN, working in RADIO TEST-MODE" + Environment.NewLine)
                     ' The log is appended to LoRa.txt in the current working directory.
                     ' WriteAllText with True appends and creates the file if needed.
@@ -54,7 +54,7 @@ Partial Public Class Form1
         ' This flag flips on every CheckedChanged, checked or unchecked, including the uncheck
         ' made from CheckBoxTest's handler. When it flips from True to False, both buffers of an
         ' open port are emptied. This code runs outside the Try.
-        If (isRXNormalTXADC) Then
+        If isRXNormalTXADC Then
             isRXNormalTXADC = False
             If Me.SerialPort1.IsOpen Then
                 Me.SerialPort1.DiscardInBuffer()
@@ -73,14 +73,14 @@ Partial Public Class Form1
                 ' The port name is checked before Open. Unchecking the box re-enters this handler,
                 ' which flips isRXNormalTXADC again and runs the Else branch, before Return ends
                 ' this call.
-                If (Me.COMPortSelect.Text.Length = 0) Then
+                If Me.COMPortSelect.Text.Length = 0 Then
                     MsgBox("Insert a valid COM Port")
                     Me.COMPortSelect.Focus()
                     Me.CheckBoxRxNormal.CheckState = CheckState.Unchecked
                     Return
                 End If
                 Me.SerialPort1.Open()
-                If (Me.SerialPort1.IsOpen = True) Then
+                If Me.SerialPort1.IsOpen = True Then
                     Me.TextBoxOUT.AppendText(DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + " PORT " + Me.COMPortSelect.Text + " OPEN, working in RX NORMAL MODE" + Environment.NewLine)
                     My.Computer.FileSystem.WriteAllText(".\LoRa.txt", DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + " PORT " + Me.COMPortSelect.Text + " OPEN, working in RX NORMAL MODE" + Environment.NewLine, True)
                 End If
@@ -292,7 +292,7 @@ Partial Public Class Form1
         ' The division is floating-point, so the ratio is kept and then rounded to two decimals.
         ' For example, 3 errors in 40 pings gives 3*100/40 = 7.5. The counters are never reset
         ' here, so the percentage covers the whole session.
-        errorTestModePercent = Math.Round((((err_counter * 100) / line_counter)), 2)
+        errorTestModePercent = Math.Round(err_counter * 100 / line_counter, 2)
         Me.PercentErrorsText.Text = errorTestModePercent
     End Sub
 
@@ -303,40 +303,38 @@ Partial Public Class Form1
         ' This counts packets since the last Clear. ClearButton resets it to 0.
         Packet_Counter += 1
         Packet_CounterTotal += 1
-        Me.AdcPacketTextBox.Text = (Packet_Counter.ToString)
+        Me.AdcPacketTextBox.Text = Packet_Counter.ToString
 
-        Me.TextBoxOUT.AppendText((DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff")) + " _  ")
+        Me.TextBoxOUT.AppendText(DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + " _  ")
         ' The log line gets the timestamp and packet number but not the hex bytes or a line break.
         ' Those only go to TextBoxOUT.
-        My.Computer.FileSystem.WriteAllText(".\LoRa.txt", ((DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff")) + " _  Packet Number: " + (Packet_CounterTotal.ToString + "  _ ")), True)
+        My.Computer.FileSystem.WriteAllText(".\LoRa.txt", DateAndTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") + " _  Packet Number: " + Packet_CounterTotal.ToString + "  _ ", True)
         If isRSSIEnabled = True Then
             ' The RSSI bytes are decoded only when the high byte is FF. For any other value the
             ' RSSITextBox keeps whatever it showed before.
-            If (msg8.ToString("X2") = "FF") Then
+            If msg8.ToString("X2") = "FF" Then
                 'calcolo con il complemento a 2 perchè i dati sono in formato signed integer
-                notDecInt = Not Convert.ToInt32((msg8.ToString("X2") + msg9.ToString("X2")).ToString(), 16)
+                notDecInt = Not Convert.ToInt32(msg8.ToString("X2") + msg9.ToString("X2"), 16)
 
                 'il 2-complemento è effettuato sommando 1 al complemento a 1
                 notHex = Hex(notDecInt + 1)
 
                 'considero solo le due cifre più significative ed elimino quelle precedenti (le prime 4) che son FFFF
                 rssiDec = Convert.ToInt32(notHex.Substring(4), 16)
-                Dim stringa As String
-                stringa = rssiDec.ToString
-                Me.RSSITextBox.Text = "- " + stringa + " dBm"
+                Me.RSSITextBox.Text = "- " + rssiDec.ToString + " dBm"
 
             ElseIf msg8.ToString("X2") = "00" Then
                 'solo in questo caso si torna a piena scala in quanto 2 al complemento della somma con 00Hex ha 2 cifre ( i riporti vengono troncati)
             End If
-            RXmsg = (msg0.ToString("X2")) + " " + (msg1.ToString("X2")) + " " + (msg2.ToString("X2")) + " " + (msg3.ToString("X2")) + " " + (msg4.ToString("X2")) + " " + (msg5.ToString("X2")) + (msg6.ToString("X2")) + " " + (msg7.ToString("X2")) + " " + (msg8.ToString("X2")) + " " + (msg9.ToString("X2")) + " "
+            RXmsg = msg0.ToString("X2") + " " + msg1.ToString("X2") + " " + msg2.ToString("X2") + " " + msg3.ToString("X2") + " " + msg4.ToString("X2") + " " + msg5.ToString("X2") + msg6.ToString("X2") + " " + msg7.ToString("X2") + " " + msg8.ToString("X2") + " " + msg9.ToString("X2") + " "
         Else
-            RXmsg = (msg0.ToString("X2")) + " " + (msg1.ToString("X2")) + " " + (msg2.ToString("X2")) + " " + (msg3.ToString("X2")) + " " + (msg4.ToString("X2")) + " " + (msg5.ToString("X2")) + (msg6.ToString("X2")) + " " + (msg7.ToString("X2")) + " "
+            RXmsg = msg0.ToString("X2") + " " + msg1.ToString("X2") + " " + msg2.ToString("X2") + " " + msg3.ToString("X2") + " " + msg4.ToString("X2") + " " + msg5.ToString("X2") + msg6.ToString("X2") + " " + msg7.ToString("X2") + " "
         End If
         ' This runs after the RSSI choice and replaces RXmsg. When the network flag is off, all 16
         ' bytes are shown whatever the RSSI setting. Otherwise 10 bytes are shown with RSSI on, 8
         ' with it off.
         If isNetEnabled = False Then
-            RXmsg = (msg0.ToString("X2")) + " " + (msg1.ToString("X2")) + " " + (msg2.ToString("X2")) + " " + (msg3.ToString("X2")) + " " + (msg4.ToString("X2")) + " " + (msg5.ToString("X2")) + (msg6.ToString("X2")) + " " + (msg7.ToString("X2")) + " " + (msg8.ToString("X2")) + " " + (msg9.ToString("X2")) + " " + (msg10.ToString("X2")) + " " + (msg11.ToString("X2")) + " " + (msg12.ToString("X2")) + " " + (msg13.ToString("X2")) + " " + (msg14.ToString("X2")) + " " + (msg15.ToString("X2")) + " "
+            RXmsg = msg0.ToString("X2") + " " + msg1.ToString("X2") + " " + msg2.ToString("X2") + " " + msg3.ToString("X2") + " " + msg4.ToString("X2") + " " + msg5.ToString("X2") + msg6.ToString("X2") + " " + msg7.ToString("X2") + " " + msg8.ToString("X2") + " " + msg9.ToString("X2") + " " + msg10.ToString("X2") + " " + msg11.ToString("X2") + " " + msg12.ToString("X2") + " " + msg13.ToString("X2") + " " + msg14.ToString("X2") + " " + msg15.ToString("X2") + " "
         End If
         Me.TextBoxOUT.AppendText(RXmsg)
 

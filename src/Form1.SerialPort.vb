@@ -75,8 +75,8 @@ Partial Public Class Form1
         ' in this form logs to the same file.
         My.Computer.FileSystem.WriteAllText(".\LoRa.txt", DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff") & " _ " & "PORT " + COMPortSelect.Text + " OPEN" & Environment.NewLine, True)
 
-        CheckBoxTest.CheckState() = CheckState.Unchecked
-        CheckBoxRxNormal.CheckState() = CheckState.Unchecked
+        CheckBoxTest.CheckState = CheckState.Unchecked
+        CheckBoxRxNormal.CheckState = CheckState.Unchecked
 
         COMPortSelect.Enabled = False
         BaudRateSelect.Enabled = False
@@ -129,8 +129,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonCloseCOM_Click(sender As Object, e As EventArgs) Handles ButtonCloseCOM.Click
-        CheckBoxTest.CheckState() = CheckState.Unchecked
-        CheckBoxRxNormal.CheckState() = CheckState.Unchecked
+        CheckBoxTest.CheckState = CheckState.Unchecked
+        CheckBoxRxNormal.CheckState = CheckState.Unchecked
 
         'Close serial port
         Dim MsgText As String
@@ -276,7 +276,7 @@ Partial Public Class Form1
                     line = SerialPort1.ReadLine
                 End If
 
-            ElseIf (isRXNormalTXADC = True) Then
+            ElseIf isRXNormalTXADC = True Then
 
                 'Serve SerialPort1.ReadByte() (diverso dal line)
 
@@ -537,49 +537,49 @@ Partial Public Class Form1
 
                     ' Each character becomes its character code. Convert.ToByte throws for codes
                     ' above 255, and the Catch then shows the syntax message.
-                    SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)))
-                    SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)))
-                    SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)))
-                    SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)))
+                    SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0))
+                    SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1))
+                    SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2))
+                    SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3))
 
                     ' Character code to nibble value: '0'..'9' minus 48, 'A'..'F' minus 55,
                     ' 'a'..'f' minus 87. For example 'B' is 66 and 66 - 55 = 11, and 'b' is 98 and
                     ' 98 - 87 = 11.
                     Select Case SendAddressHex1ByteInt
                         Case 48 To 57
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 48)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 48
                         Case 65 To 70
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 55)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 55
                         Case 97 To 102
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 87)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 87
                     End Select
 
                     Select Case SendAddressHex2ByteInt
                         Case 48 To 57
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 48)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 48
                         Case 65 To 70
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 55)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 55
                         Case 97 To 102
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 87)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 87
                     End Select
 
                     Select Case SendAddressHex3ByteInt
                         Case 48 To 57
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 48)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 48
                         Case 65 To 70
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 55)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 55
                         Case 97 To 102
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 87)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 87
                     End Select
 
 
                     Select Case SendAddressHex4ByteInt
                         Case 48 To 57
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 48)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 48
                         Case 65 To 70
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 55)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 55
                         Case 97 To 102
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 87)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 87
                     End Select
                     ' A character that is not a hex digit keeps its character code, above 15.
                     If SendAddressHex1ByteInt > 15 Or SendAddressHex2ByteInt > 15 Or SendAddressHex3ByteInt > 15 Or SendAddressHex4ByteInt > 15 Then Throw New FormatException()
@@ -644,46 +644,46 @@ Partial Public Class Form1
                     Dim SendAddressHex1Byte, SendAddressHex2Byte As Byte
                     Dim SendAddressString As String
 
-                    SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)))
-                    SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)))
-                    SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)))
-                    SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)))
+                    SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0))
+                    SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1))
+                    SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2))
+                    SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3))
 
                     Select Case SendAddressHex1ByteInt
                         Case 48 To 57
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 48)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 48
                         Case 65 To 70
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 55)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 55
                         Case 97 To 102
-                            SendAddressHex1ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(0)) - 87)
+                            SendAddressHex1ByteInt = Convert.ToByte(Send.Chars(0)) - 87
                     End Select
 
                     Select Case SendAddressHex2ByteInt
                         Case 48 To 57
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 48)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 48
                         Case 65 To 70
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 55)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 55
                         Case 97 To 102
-                            SendAddressHex2ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(1)) - 87)
+                            SendAddressHex2ByteInt = Convert.ToByte(Send.Chars(1)) - 87
                     End Select
 
                     Select Case SendAddressHex3ByteInt
                         Case 48 To 57
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 48)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 48
                         Case 65 To 70
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 55)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 55
                         Case 97 To 102
-                            SendAddressHex3ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(2)) - 87)
+                            SendAddressHex3ByteInt = Convert.ToByte(Send.Chars(2)) - 87
                     End Select
 
 
                     Select Case SendAddressHex4ByteInt
                         Case 48 To 57
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 48)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 48
                         Case 65 To 70
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 55)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 55
                         Case 97 To 102
-                            SendAddressHex4ByteInt = Convert.ToInt32(Convert.ToByte(Send.Chars(3)) - 87)
+                            SendAddressHex4ByteInt = Convert.ToByte(Send.Chars(3)) - 87
                     End Select
                     ' A character that is not a hex digit keeps its character code, above 15.
                     If SendAddressHex1ByteInt > 15 Or SendAddressHex2ByteInt > 15 Or SendAddressHex3ByteInt > 15 Or SendAddressHex4ByteInt > 15 Then Throw New FormatException()
