@@ -4,7 +4,6 @@ Imports Microsoft.VisualBasic
 
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Takes the line that was read, Nothing for a frame, and returns nothing. A frame is read from

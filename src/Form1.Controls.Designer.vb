@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents COMPortSelect As System.Windows.Forms.ComboBox

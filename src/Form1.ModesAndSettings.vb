@@ -1,7 +1,6 @@
 Option Explicit On
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
 
     'Richiesto da Progettazione Windows Form

@@ -4,7 +4,6 @@ Imports System.IO
 Imports System.DateTime
 
 Partial Public Class Form1
-    Inherits Form
 
     Private Sub ButtonOpenCOM_Click(sender As Object, e As EventArgs) Handles ButtonOpenCOM.Click
 

@@ -2,7 +2,6 @@ Imports System.ComponentModel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Starts as an empty string rather than Nothing, so string operations on it work before a port
