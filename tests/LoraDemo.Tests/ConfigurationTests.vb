@@ -1,4 +1,4 @@
-''' <summary>Jobs 7 to 11: command mode, typed commands, the register read-out, presets and radio parameters.</summary>
+''' <summary>Command mode, typed commands, the register read-out, presets and radio parameters.</summary>
 Public Class ConfigurationTests
 
     <Fact>

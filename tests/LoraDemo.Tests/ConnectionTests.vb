@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 6 and 15: start, port list, baud rate, open, close, monitor, event log.</summary>
+''' <summary>Start, port list, baud rate, open, close, monitor, event log.</summary>
 Public Class ConnectionTests
 
     <Fact>

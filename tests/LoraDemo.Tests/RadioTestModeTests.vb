@@ -1,4 +1,4 @@
-''' <summary>Job 13: the ping/pong radio test.</summary>
+''' <summary>The ping/pong radio test.</summary>
 Public Class RadioTestModeTests
 
     Private Shared Sub StartAsPingPongMaster(rig As Rig)

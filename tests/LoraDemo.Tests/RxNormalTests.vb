@@ -1,4 +1,4 @@
-''' <summary>Job 14: RX Normal / TX ADC mode, against the module stand-in sending ADC frames.</summary>
+''' <summary>RX Normal / TX ADC mode, against the module stand-in sending ADC frames.</summary>
 Public Class RxNormalTests
 
     ''' <summary>The bytes of the last frame shown in the monitor.</summary>

@@ -1,4 +1,4 @@
-''' <summary>Job 12: Sending String Mode, and the \xnnnn address translation it shares with the command box.</summary>
+''' <summary>Sending String Mode, and the \xnnnn address translation it shares with the command box.</summary>
 Public Class SendStringTests
 
     Const Syntax = "To insert a destination address the correct syntax is: \xnnnn"
